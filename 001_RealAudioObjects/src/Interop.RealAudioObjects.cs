@@ -15,6 +15,62 @@ namespace RealAudioObjects
     [System.Runtime.InteropServices.ComImportAttribute()] [System.Runtime.InteropServices.GuidAttribute("CFCDAA01-8BE4-11CF-B84B-0020AFBBCCFA")] [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4176)))]
     public interface IRealAudio
     {
+        [System.Runtime.InteropServices.DispIdAttribute(102)]
+        string Source {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(103)]
+        string Console {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(104)]
+        string Controls {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(105)]
+        bool NoLabels {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(106)]
+        bool AutoStart {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(107)]
+        bool AutoGotoURL {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(108)]
+        string WindowName {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] get;
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] set;
+        }
+        
         /// <summary>
         /// InternalCall with no body is the form the runtime expects for imported COM members; the
         /// runtime supplies the call itself. The DispId values matter to late-bound (IDispatch)
@@ -702,5 +758,21 @@ namespace RealAudioObjects
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(354)]
         void EnsureTranscryptionLicense([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string pVal);
+    }
+    
+    /// <summary>
+    /// The coclass interface: IRealAudio with the player's events, created as RealAudioClass.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImportAttribute()] [System.Runtime.InteropServices.GuidAttribute("CFCDAA01-8BE4-11CF-B84B-0020AFBBCCFA")] [System.Runtime.InteropServices.CoClassAttribute(typeof(RealAudioClass))]
+    public interface RealAudio : IRealAudio, DRealAudioEvents_Event
+    {
+    }
+    
+    /// <summary>
+    /// The event side of RealAudioClass. No member of it is called.
+    /// </summary>
+    [System.Runtime.InteropServices.ComVisibleAttribute(false)]
+    public interface DRealAudioEvents_Event
+    {
     }
 }

@@ -146,119 +146,91 @@ namespace RealAudioObjects
 	/// marshalling. ComVisible(false) keeps the delegates out of any exported type library, so they
 	/// exist only for managed subscribers.
 	/// </summary>
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnAuthorChangeEventHandler([MarshalAs(UnmanagedType.BStr)] string bstrAuthor);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnBufferingEventHandler(int lFlags, int lPercentage);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnClipClosedEventHandler();
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnClipOpenedEventHandler([MarshalAs(UnmanagedType.BStr)] string shortClipName, [MarshalAs(UnmanagedType.BStr)] string url);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnContactingEventHandler([MarshalAs(UnmanagedType.BStr)] string bstrContacting);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnCopyrightChangeEventHandler([MarshalAs(UnmanagedType.BStr)] string bstrCopyright);
 
 	/// <summary>
 	/// Must stay in step with the error event above; a mismatch in parameter order or width is not
 	/// reported at compile time and only shows up when the event fires.
 	/// </summary>
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnErrorMessageEventHandler(short uSeverity, int uRMACode, int uUserCode, [MarshalAs(UnmanagedType.BStr)] string pUserString, [MarshalAs(UnmanagedType.BStr)] string pMoreInfoURL, [MarshalAs(UnmanagedType.BStr)] string pErrorString);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnGotoURLEventHandler([MarshalAs(UnmanagedType.BStr)] string url, [MarshalAs(UnmanagedType.BStr)] string target);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnKeyDownEventHandler(int nFlags, int nKey);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnKeyPressEventHandler(int nFlags, int nKey);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnKeyUpEventHandler(int nFlags, int nKey);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnLButtonDownEventHandler(int nFlags, int nX, int nY);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnLButtonUpEventHandler(int nFlags, int nX, int nY);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnMouseMoveEventHandler(int nFlags, int nX, int nY);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnMuteChangeEventHandler(int bMute);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnPlayStateChangeEventHandler(int lNewState);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnPositionChangeEventHandler(int lPos, int lLen);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnPostSeekEventHandler(int lOldTime, int lNewTime);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnPreFetchCompleteEventHandler();
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnPreSeekEventHandler(int lOldTime, int lNewTime);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnPresentationClosedEventHandler();
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnPresentationOpenedEventHandler();
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnRButtonDownEventHandler(int nFlags, int nX, int nY);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnRButtonUpEventHandler(int nFlags, int nX, int nY);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnShowStatusEventHandler([MarshalAs(UnmanagedType.BStr)] string statusText);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnStateChangeEventHandler(int lOldState, int lNewState);
 
 	[ComVisible(false)]
-	[TypeLibType((short)16)]
 	public delegate void DRealAudioEvents_OnStatsInfoChangeEventHandler([MarshalAs(UnmanagedType.BStr)] string bstrStats);
 
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnTitleChangeEventHandler([MarshalAs(UnmanagedType.BStr)] string bstrTitle);
 
@@ -266,7 +238,6 @@ namespace RealAudioObjects
 	/// The short parameter must match the volume event's 16-bit argument; an int here would no
 	/// longer bind to that event's signature.
 	/// </summary>
-	[TypeLibType((short)16)]
 	[ComVisible(false)]
 	public delegate void DRealAudioEvents_OnVolumeChangeEventHandler(short nVol);
 }

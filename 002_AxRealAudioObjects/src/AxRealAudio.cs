@@ -13,7 +13,7 @@ namespace AxRealAudioObjects {
     [DesignTimeVisibleAttribute(true),
      System.Windows.Forms.AxHost.ClsidAttribute("{cfcdaa03-8be4-11cf-b84b-0020afbbccfa}")
     ]
-    public class AxRealAudio : System.Windows.Forms.AxHost
+    public class AxRealAudio : Stubs.ActiveXHost
     {
    
         /// <summary>
@@ -33,7 +33,7 @@ namespace AxRealAudioObjects {
         /// Advise cookie for the DRealAudioEvents connection point. It is null until CreateSink
         /// gets past the ConnectionPointCookie constructor. DetachSink disconnects through it.
         /// </summary>
-        private System.Windows.Forms.AxHost.ConnectionPointCookie cookie = null;        
+        private Stubs.ActiveXHost.ConnectionPointCookie cookie = null;        
 
         /// <summary>
         /// Handler lists for the relayed events, one field per event. Null means nobody has
@@ -1755,7 +1755,7 @@ namespace AxRealAudioObjects {
                 eventMulticaster = new AxRealAudioEventMulticaster(this);
 
                 // Create connection point and advise it
-                cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, eventMulticaster, typeof(RealAudioObjects.DRealAudioEvents));
+                cookie = new Stubs.ActiveXHost.ConnectionPointCookie(this.ocx, eventMulticaster, typeof(RealAudioObjects.DRealAudioEvents));
             }
             catch ( System.Exception ) {
             }
