@@ -386,9 +386,10 @@ Public Class Form1
                 Data = Data.Replace("===============" & vbCrLf, "@")
                 If fromfile Then allData = Data.Trim().Split("@")
                 languagelist.Items.Clear()
-                ' Split with a string argument splits on its first character, CR, so every entry
-                ' after the first keeps the LF. This is why the codes are trimmed before use.
-                languagelist.Items.AddRange(allData(0).Split(vbCrLf))
+                ' The shown lists split on the whole CR LF. Split with a string argument splits on
+                ' its first character, CR, so there every entry after the first keeps the LF: this
+                ' is why the codes are trimmed before use.
+                languagelist.Items.AddRange(allData(0).Split(New String() {vbCrLf}, StringSplitOptions.None))
                 languagelist.SelectedIndex = settings.ci
                 ' The block ends with a line break, so the split leaves one trailing piece, which
                 ' is removed here and in the lists below.
@@ -402,7 +403,7 @@ Public Class Form1
                 Data = Data.Replace("---------------------------" & vbCrLf, "@")
                 _record = Data.Trim().Split("@")
                 recordtypelist.Items.Clear()
-                recordtypelist.Items.AddRange(_record(0).Split(vbCrLf))
+                recordtypelist.Items.AddRange(_record(0).Split(New String() {vbCrLf}, StringSplitOptions.None))
                 recordtypelist.Items.Remove(recordtypelist.Items(recordtypelist.Items.Count - 1))
                 recordtypelist.SelectedIndex = settings.recordtype
                 ClassicButton.Text = _record(1).Split(vbCrLf)(0).Trim()
@@ -461,10 +462,10 @@ Public Class Form1
                         recordlist.Items.Clear()
                         ' Inside a language, part 0 lists the reciters and part k+1 lists the
                         ' records of reciter k.
-                        shaiklist.Items.AddRange(allAud(languagelist.SelectedIndex)(0).Split(vbCrLf)) 'index from 1
+                        shaiklist.Items.AddRange(allAud(languagelist.SelectedIndex)(0).Split(New String() {vbCrLf}, StringSplitOptions.None)) 'index from 1
                         shaiklist.Items.Remove(shaiklist.Items(shaiklist.Items.Count - 1))
                         shaiklist.SelectedIndex = settings.shaikname
-                        recordlist.Items.AddRange(allAud(languagelist.SelectedIndex)(shaiklist.SelectedIndex + 1).Split(vbCrLf))
+                        recordlist.Items.AddRange(allAud(languagelist.SelectedIndex)(shaiklist.SelectedIndex + 1).Split(New String() {vbCrLf}, StringSplitOptions.None))
                         ' The first two lines and the last line of a reciter's part are not
                         ' titles. Record index r is therefore line r+2 of the part, while its code
                         ' is line r+1 of the code block.
@@ -474,10 +475,10 @@ Public Class Form1
                     Case 1 'quran video
                         shaiklist.Items.Clear()
                         recordlist.Items.Clear()
-                        shaiklist.Items.AddRange(allVid(languagelist.SelectedIndex)(0).Split(vbCrLf)) 'index from 1
+                        shaiklist.Items.AddRange(allVid(languagelist.SelectedIndex)(0).Split(New String() {vbCrLf}, StringSplitOptions.None)) 'index from 1
                         shaiklist.Items.Remove(shaiklist.Items(shaiklist.Items.Count - 1))
                         shaiklist.SelectedIndex = settings.shaikname
-                        recordlist.Items.AddRange(allVid(languagelist.SelectedIndex)(shaiklist.SelectedIndex + 1).Split(vbCrLf))
+                        recordlist.Items.AddRange(allVid(languagelist.SelectedIndex)(shaiklist.SelectedIndex + 1).Split(New String() {vbCrLf}, StringSplitOptions.None))
                         recordlist.Items.Remove(recordlist.Items(0))
                         recordlist.Items.Remove(recordlist.Items(0))
                         recordlist.Items.Remove(recordlist.Items(recordlist.Items.Count - 1))
