@@ -129,7 +129,7 @@ Public Class Form1
             If ((m.WParam.ToString() = "38") Or (m.WParam.ToString() = "40")) Then Return True
         ElseIf (m.Msg = WM_KEYDOWN) Then
             If ((m.WParam.ToString() = "38") Or (m.WParam.ToString() = "40")) Then Return True
-        Else
+        End If
             Select Case (mKeyState)
                 Case Keys.BrowserBack, Keys.BrowserFavorites, _
                      Keys.BrowserForward, Keys.BrowserHome, _
@@ -167,7 +167,6 @@ Public Class Form1
                     Return False
             End Select
 
-        End If
     End Function
 
 
