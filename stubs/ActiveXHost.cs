@@ -19,7 +19,6 @@ namespace Stubs
 
         readonly Guid clsid;
         object ocx;
-        AboutBoxDelegate aboutBox;
 
         protected delegate void AboutBoxDelegate();
 
@@ -50,10 +49,8 @@ namespace Stubs
 
         protected virtual void DetachSink() { }
 
-        protected void SetAboutBoxDelegate(AboutBoxDelegate d)
-        {
-            aboutBox = d;
-        }
+        /// <summary>No stand-in shows an about box.</summary>
+        protected void SetAboutBoxDelegate(AboutBoxDelegate d) { }
 
         public void BeginInit() { }
 
