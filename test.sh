@@ -5,11 +5,12 @@ set -uo pipefail
 cd "$(dirname "$0")"
 dotnet build 3bag.slnx -v quiet -nologo || exit 1
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  display=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$display" 2>/dev/null &
   xvfb=$!
-  trap 'kill $xvfb' EXIT
-  export DISPLAY=:97
-  sleep 1
+  trap 'kill $xvfb; rm -f "$display"' EXIT
+  for i in $(seq 100); do [ -s "$display" ] && break; sleep 0.1; done
+  export DISPLAY=:$(cat "$display")
 fi
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" --inprocess --noresult \

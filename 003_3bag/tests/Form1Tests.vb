@@ -135,6 +135,7 @@ Imports System.Threading
         Raise(second, "OnMouseUp", New MouseEventArgs(MouseButtons.Middle, 1, 0, 0, 0))
         Assert.AreEqual(0, second.Left)
 
+        Cursor.Position = Point.Empty
         Raise(second, "OnMouseLeave", EventArgs.Empty)
         Pump(300)
         Assert.Less(first.Top, top)
