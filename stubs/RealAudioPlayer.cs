@@ -37,7 +37,7 @@ namespace Stubs
             object result = returns == typeof(void) ? null : (returns.IsValueType ? Activator.CreateInstance(returns) : null);
             if (name.StartsWith("get_") || (name.StartsWith("Get") && call.ArgCount == 0))
             {
-                string key = name.Substring(name.StartsWith("get_") ? 4 : 3);
+                string key = Key(name);
                 if (key == "PlayState") result = playState;
                 else if (values.ContainsKey(key)) result = values[key];
             }
@@ -45,13 +45,19 @@ namespace Stubs
             {
                 Console.WriteLine(call.ArgCount == 0 ? name : name + " " + string.Join(" ", call.Args));
                 if (name.StartsWith("set_") || (name.StartsWith("Set") && call.ArgCount == 1))
-                    values[name.Substring(name.StartsWith("set_") ? 4 : 3)] = call.Args[0];
+                    values[Key(name)] = call.Args[0];
                 else if (name == "DoPlay") Play();
                 else if (name == "DoPlayPause") { if (playState == Playing) ChangeState(Paused); else Play(); }
                 else if (name == "DoPause") ChangeState(Paused);
                 else if (name == "DoStop") ChangeState(Stopped);
             }
             return new ReturnMessage(result, null, 0, call.LogicalCallContext, call);
+        }
+
+        /// <summary>What a Get/Set pair and its property accessors share: GetSource, get_Source: Source.</summary>
+        static string Key(string name)
+        {
+            return name.Substring(name[3] == '_' ? 4 : 3);
         }
 
         void Play()
