@@ -62,10 +62,12 @@ Public Class Form1
             '###
             Application.Run(New Form1())
         Else
-            ' "My Application" is already running.
-            ShowWindowAsync(myProcess(0).MainWindowHandle, Form1.ShowWindowConstants.SW_SHOWMINIMIZED)
+            ' "My Application" is already running: the listed process that is not this one.
+            Dim running As Process = myProcess(0)
+            If running.Id = Process.GetCurrentProcess().Id Then running = myProcess(1)
+            ShowWindowAsync(running.MainWindowHandle, Form1.ShowWindowConstants.SW_SHOWMINIMIZED)
             ' Minimizing first and then restoring brings the running window back in front.
-            ShowWindowAsync(myProcess(0).MainWindowHandle, Form1.ShowWindowConstants.SW_RESTORE)
+            ShowWindowAsync(running.MainWindowHandle, Form1.ShowWindowConstants.SW_RESTORE)
         End If
     End Sub
 
@@ -261,6 +263,7 @@ Public Class Form1
                 width = newWidth
             End If
         Next
+        g.Dispose()
         ' The 30 pixels of padding added here are subtracted again when Timer1 restores the box.
         width += 30
         senderComboBox.DropDownWidth = width
@@ -527,6 +530,7 @@ Public Class Form1
                 MsgBox("No connection found") : Return
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -668,7 +672,7 @@ Public Class Form1
         ienglish = New String(10) {}
         ienglish = Data.Trim().Split("@")
         For i As Integer = 0 To lblMsg.Length - 1
-            If lblMsg(i) IsNot Nothing Then lblMsg(i).Dispose()
+            If lblMsg(i) IsNot Nothing Then lblMsg(i).Dispose() : lblMsg(i) = Nothing
         Next
         TotalHeight = 0
         ' The text and link blocks must split into the same number of entries, and there can be at
@@ -719,10 +723,10 @@ Public Class Form1
     Private Sub tmrScroll_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrScroll.Tick
 
         Dim I As Integer = 0
-        ' Only labels 0 to 2 are checked and moved, so the ticker needs at least three entries.
+        ' Every label of the current entries is checked and moved; the empty slots are skipped.
         ' Label 0 drives the scroll, and the others follow at their stored offsetTop.
-        For I = 0 To 2
-            If lblMsg(I).Tickpaused Then Exit Sub
+        For I = 0 To lblMsg.Length - 1
+            If lblMsg(I) IsNot Nothing AndAlso lblMsg(I).Tickpaused Then Exit Sub
         Next
         ' Label 0 climbs 1 pixel per tick. Once the whole stack, TotalHeight tall, has passed the
         ' top, it restarts just below the bottom of picHolder.
@@ -731,8 +735,8 @@ Public Class Form1
         Else
             lblMsg(0).Top = Me.picHolder.Height
         End If
-        For I = 1 To 2
-            lblMsg(I).Top = lblMsg(0).Top + lblMsg(I).offsetTop
+        For I = 1 To lblMsg.Length - 1
+            If lblMsg(I) IsNot Nothing Then lblMsg(I).Top = lblMsg(0).Top + lblMsg(I).offsetTop
         Next
 
     End Sub

@@ -88,7 +88,9 @@ Partial Public Class MovableLabel
 
         If url.Trim() <> "" Then
             Me.Cursor = Cursors.Hand
+            Dim replaced As System.Drawing.Font = Me.Font
             Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Underline, Drawing.GraphicsUnit.Point, CType(178, Byte))
+            replaced.Dispose()
         End If
 
     End Sub
@@ -99,7 +101,9 @@ Partial Public Class MovableLabel
     Private Sub lblMsg_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         Tickpaused = False
         Me.Cursor = Cursors.Default
+        Dim replaced As System.Drawing.Font = Me.Font
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point, CType(178, Byte))
+        replaced.Dispose()
     End Sub
 
 End Class

@@ -122,6 +122,7 @@ Imports System.Threading
         Pump(300)
         Assert.Less(first.Top, top)
         Assert.AreEqual(first.Top + second.offsetTop, second.Top)
+        Assert.AreEqual(first.Top + form.lblMsg(3).offsetTop, form.lblMsg(3).Top, "the fourth entry")
 
         Raise(second, "OnMouseEnter", EventArgs.Empty)
         top = first.Top
@@ -137,6 +138,12 @@ Imports System.Threading
 
         Cursor.Position = Point.Empty
         Raise(second, "OnMouseLeave", EventArgs.Empty)
+        Pump(300)
+        Assert.Less(first.Top, top)
+
+        ' French has two entries.
+        first = Open(2).lblMsg(0)
+        top = first.Top
         Pump(300)
         Assert.Less(first.Top, top)
     End Sub
