@@ -14,8 +14,8 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" --inprocess --noresult \
-  002_AxRealAudioObjects/tests/bin/Debug/net48/AxRealAudioObjects.Tests.dll \
-  003_3bag/tests/bin/Debug/net48/3bag.Tests.dll | tee /tmp/3bag-tests.log
+  AxRealAudioObjects/tests/bin/Debug/net48/AxRealAudioObjects.Tests.dll \
+  3bag/tests/bin/Debug/net48/3bag.Tests.dll | tee /tmp/3bag-tests.log
 status=${PIPESTATUS[0]}
 sed -n 's/^ *Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\),.*/\1 passed, \2 failed/p' /tmp/3bag-tests.log
 exit "$status"

@@ -7,5 +7,5 @@ python3 "$stubs/site.py" "$port" &
 site=$!
 trap 'kill $site' EXIT
 sleep 1
-cd "$stubs/../003_3bag/src/bin/Debug/net48" &&
+cd "$stubs/../3bag/src/bin/Debug/net48" &&
   http_proxy=http://127.0.0.1:$port PATH="$stubs/bin:$PATH" MONO_IOMAP=all mono 3bag.exe "$@"
