@@ -80,7 +80,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub wbMain_BeforeNavigate2(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_BeforeNavigate2Event) Handles WebBrowser1.BeforeNavigate2
+    Private Sub WebBrowser1_BeforeNavigate2(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_BeforeNavigate2Event) Handles WebBrowser1.BeforeNavigate2
         ' While Bstop is set, every navigation of WebBrowser1 is cancelled.
         If Bstop Then e.cancel = True
     End Sub
@@ -97,7 +97,7 @@ Public Class Form1
     Private WM_NCRBUTTONUP As Integer = &HA5
     Private WM_NCRBUTTONDBLCLK As Integer = &HA6
 
-    Private WM_Backspace As Integer = &H8
+    Private WM_KILLFOCUS As Integer = &H8
     Private WM_MOUSEWHEEL As Integer = &H20A
     Private WM_RBUTTONDOWN As Integer = &H204
     Private WM_RBUTTONUP As Integer = &H205
@@ -122,7 +122,7 @@ Public Class Form1
 
         If (m.Msg = WM_NCRBUTTONDOWN) Then Return True
 
-        If (m.Msg = WM_Backspace) Then Return True
+        If (m.Msg = WM_KILLFOCUS) Then Return True
         If (m.Msg = WM_MOUSEWHEEL) Then Return True
 
 
@@ -140,14 +140,14 @@ Public Class Form1
                 Case Keys.RButton
                     Return True
                 Case Keys.Back
-                    If (m.Msg = 256) Then
+                    If (m.Msg = WM_KEYDOWN) Then
                         Bstop = True
                     Else : Bstop = False
                     End If
                 Case Keys.F5
                     Return True
                 Case Keys.ControlKey
-                    If (m.Msg = 256) Then
+                    If (m.Msg = WM_KEYDOWN) Then
                         Ctrl = True
                     Else : Ctrl = False
                     End If
@@ -221,7 +221,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub AxWebBrowser1_DocumentComplete(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_DocumentCompleteEvent) Handles WebBrowser1.DocumentComplete
+    Private Sub WebBrowser1_DocumentComplete(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_DocumentCompleteEvent) Handles WebBrowser1.DocumentComplete
         ' Only the top-level document is matched, not its frames.
         If e.pDisp Is WebBrowser1.Application Then
             WebBrowser1.Document.body.scroll = "no"
@@ -241,7 +241,7 @@ Public Class Form1
     Private shaiklistWidth As Integer
     Private shaiklistLeft As Integer
     Private shaikdroppedbefor As Boolean
-    Private videodroppedbefor As Boolean
+    Private recorddroppedbefor As Boolean
 
     Private Sub AdjustWidthComboBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim senderComboBox As ComboBox = CType(sender, ComboBox)
@@ -256,7 +256,7 @@ Public Class Form1
             vertScrollBarWidth = 0
         End If
 
-        For Each s As String In CType(sender, ComboBox).Items
+        For Each s As String In senderComboBox.Items
             Dim newWidth As Integer
             newWidth = CInt(g.MeasureString(s, font).Width) + vertScrollBarWidth
             If width < newWidth Then
@@ -274,7 +274,7 @@ Public Class Form1
         If senderComboBox.Name = "shaiklist" Then
             shaikdroppedbefor = True
         Else
-            videodroppedbefor = True
+            recorddroppedbefor = True
         End If
 
     End Sub
@@ -289,8 +289,8 @@ Public Class Form1
 
         End If
 
-        If videodroppedbefor = True AndAlso recordlist.DroppedDown = False Then
-            videodroppedbefor = False
+        If recorddroppedbefor = True AndAlso recordlist.DroppedDown = False Then
+            recorddroppedbefor = False
             recordlist.DropDownWidth = recordlist.DropDownWidth - 30
             ' recordlist is restored to shaiklist's saved position and width, so both boxes are
             ' assumed to share the same geometry.
@@ -317,7 +317,6 @@ Public Class Form1
             GroupBox4.Text = resources.GetString("GroupBox4.Text")
             GroupBox5.Text = resources.GetString("GroupBox5.Text")
 
-            GroupBox6.Text = resources.GetString("GroupBox6.Text")
             GroupBox6.Text = resources.GetString("GroupBox6.Text")
             GroupBox7.Text = resources.GetString("GroupBox7.Text")
         Catch
@@ -397,19 +396,19 @@ Public Class Form1
                 ' is removed here and in the lists below.
                 languagelist.Items.Remove(languagelist.Items(languagelist.Items.Count - 1))
 
-                Dim _record As String() 'titles of the records "juz 1 (1,2,3/record, sourah, ..)" 
+                Dim typeParts As String()
 
                 ' Block language+1 holds the record types, then a dashed line, then the caption
                 ' lines for the two buttons.
-                Data = allData(languagelist.SelectedIndex + 1) 'records name returns array; every element in the array =list of records for specific shaik
+                Data = allData(languagelist.SelectedIndex + 1)
                 Data = Data.Replace("---------------------------" & vbCrLf, "@")
-                _record = Data.Trim().Split("@")
+                typeParts = Data.Trim().Split("@")
                 recordtypelist.Items.Clear()
-                recordtypelist.Items.AddRange(_record(0).Split(New String() {vbCrLf}, StringSplitOptions.None))
+                recordtypelist.Items.AddRange(typeParts(0).Split(New String() {vbCrLf}, StringSplitOptions.None))
                 recordtypelist.Items.Remove(recordtypelist.Items(recordtypelist.Items.Count - 1))
                 recordtypelist.SelectedIndex = settings.recordtype
-                ClassicButton.Text = _record(1).Split(vbCrLf)(0).Trim()
-                uploaderButton.Text = _record(1).Split(vbCrLf)(1).Trim()
+                ClassicButton.Text = typeParts(1).Split(vbCrLf)(0).Trim()
+                uploaderButton.Text = typeParts(1).Split(vbCrLf)(1).Trim()
 
                 Fname = "xlistx-aud.txt"
 
@@ -422,7 +421,7 @@ Public Class Form1
                 If Data <> "" Then
 
                     Data = Data.Replace("+++++++++++++++" & vbCrLf, "@")
-                    Dim listParts As String() = New String(10) {}
+                    Dim listParts As String()
 
 
                     If fromfile Then
@@ -446,7 +445,7 @@ Public Class Form1
                 If Data.IndexOf("<HTML>") >= 0 Then Data = ""
                 If Data <> "" Then
                     Data = Data.Replace("+++++++++++++++" & vbCrLf, "@")
-                    Dim listParts As String() = New String(10) {}
+                    Dim listParts As String()
 
                     If fromfile Then
                         listParts = Data.Split("@")
@@ -488,11 +487,8 @@ Public Class Form1
                 recordlist.SelectedIndex = settings.recordname
 
                 If fromfile Then
-                    Dim Audcode As String()
-
                     ' The code arrays are sized from the first language's part count, so every
                     ' language must list the same reciters.
-                    ReDim Audcode(allAud(0).Length + 1)
                     ReDim allAudCode(allAud(0).Length + 1)
                     Dim AllDataLines As String()
                     Fname = "xlistx-audcode.txt"
@@ -508,7 +504,6 @@ Public Class Form1
                         End If
                     Next i
 
-                    ReDim Audcode(allVid(0).Length + 1)
                     ReDim allVidCode(allVid(0).Length + 1)
                     Fname = "xlistx-vidcode.txt"
 
@@ -534,7 +529,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Public Function getstamp(ByVal host As String) As String
+    Public Function getstamp(ByVal url As String) As String
         Dim xmlhttp As New MSXML2.XMLHTTP26
         Dim hold_time As Long
         getstamp = ""
@@ -542,7 +537,7 @@ Public Class Form1
 
             ' A timestamp is added, on top of the caller's tick count, and no-cache headers are
             ' sent, so that cached copies of old lists are not returned. Any exception yields "".
-            xmlhttp.open("GET", host & "?sid=" & DateTime.Now.ToString(), False)
+            xmlhttp.open("GET", url & "?sid=" & DateTime.Now.ToString(), False)
             xmlhttp.setRequestHeader("Content-Type", "text/xml")
             xmlhttp.setRequestHeader("charset", "utf-8")
             xmlhttp.setRequestHeader("Expires", "Mon, 26 Jul 1997 05:00:00 GMT")
@@ -639,10 +634,10 @@ Public Class Form1
                     AxRealAudio1.Visible = False
                     ' A video code has fields separated by "^". Field 1 is the type and field 2
                     ' the id, and an empty code leaves the browser where it is.
-                    Dim url2 As String = allVidCode(shaiklist.SelectedIndex)(recordlist.SelectedIndex + 1).Trim()
+                    Dim vidcode As String = allVidCode(shaiklist.SelectedIndex)(recordlist.SelectedIndex + 1).Trim()
 
-                    If url2 <> "" Then
-                        WebBrowser1.Navigate2("http://www.recitations.example/3bag/getvid.php?vidtpye=" & url2.Split("^")(1) & "&vidid=" & url2.Split("^")(2))
+                    If vidcode <> "" Then
+                        WebBrowser1.Navigate2("http://www.recitations.example/3bag/getvid.php?vidtpye=" & vidcode.Split("^")(1) & "&vidid=" & vidcode.Split("^")(2))
                     End If
             End Select
         Catch exp As Exception
@@ -655,8 +650,8 @@ Public Class Form1
     Private Sub updateticknews()
         If connected = False Then Exit Sub
         Dim Data As String
-        Dim iarabic As String()
-        Dim ienglish As String()
+        Dim tickTexts As String()
+        Dim tickLinks As String()
 
         ' The combined list file is split into blocks on "@", and the ticker uses two groups of
         ' them. With 4 languages and English selected (index 1), ticker texts come from block 4 +
@@ -664,21 +659,19 @@ Public Class Form1
         ' per-language record types, and block 0 holds the language names.
         Data = allData(languagelist.Items.Count + languagelist.SelectedIndex + 1)
         Data = Data.Replace("---------------------------", "@")
-        iarabic = New String(10) {}
-        iarabic = Data.Trim().Split("@")
+        tickTexts = Data.Trim().Split("@")
 
         Data = allData(languagelist.Items.Count * 2 + languagelist.SelectedIndex + 1)
         Data = Data.Replace("---------------------------", "@")
-        ienglish = New String(10) {}
-        ienglish = Data.Trim().Split("@")
+        tickLinks = Data.Trim().Split("@")
         For i As Integer = 0 To lblMsg.Length - 1
             If lblMsg(i) IsNot Nothing Then lblMsg(i).Dispose() : lblMsg(i) = Nothing
         Next
         TotalHeight = 0
         ' The text and link blocks must split into the same number of entries, and there can be at
         ' most 11, the slots in lblMsg.
-        For i As Integer = 0 To iarabic.Length - 1
-            creatLabels(i, iarabic(i), ienglish(i).Trim())
+        For i As Integer = 0 To tickTexts.Length - 1
+            creatLabels(i, tickTexts(i), tickLinks(i).Trim())
         Next
 
     End Sub
@@ -800,14 +793,14 @@ Public Class Form1
         Try
             Me.WriteSettings("profile.bin")
             If startclassical Then
-                Dim FormMesg As New System.Diagnostics.Process
-                FormMesg.StartInfo.FileName = "3bag-classical.exe"
-                FormMesg.StartInfo.UseShellExecute = False
-                FormMesg.StartInfo.CreateNoWindow = True
-                FormMesg.StartInfo.RedirectStandardInput = True
-                FormMesg.StartInfo.RedirectStandardOutput = True
-                FormMesg.StartInfo.RedirectStandardError = True
-                FormMesg.Start()
+                Dim classical As New System.Diagnostics.Process
+                classical.StartInfo.FileName = "3bag-classical.exe"
+                classical.StartInfo.UseShellExecute = False
+                classical.StartInfo.CreateNoWindow = True
+                classical.StartInfo.RedirectStandardInput = True
+                classical.StartInfo.RedirectStandardOutput = True
+                classical.StartInfo.RedirectStandardError = True
+                classical.Start()
             End If
         Catch ex As Exception
         End Try

@@ -82,7 +82,7 @@ Partial Public Class MovableLabel
     ''' <summary>
     ''' Tickpaused stays True while the pointer is over the label; link styling only with a url.
     ''' </summary>
-    Private Sub lblMsg_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
+    Private Sub MovableLabel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
         Tickpaused = True
 
 
@@ -98,7 +98,7 @@ Partial Public Class MovableLabel
     ''' <summary>
     ''' Resets even for labels without a url.
     ''' </summary>
-    Private Sub lblMsg_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
+    Private Sub MovableLabel_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         Tickpaused = False
         Me.Cursor = Cursors.Default
         Dim replaced As System.Drawing.Font = Me.Font
