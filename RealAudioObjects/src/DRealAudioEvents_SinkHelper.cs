@@ -49,45 +49,45 @@ namespace RealAudioObjects
         /// null delegate would throw, and the exception would be returned to the COM caller as a
         /// failure.
         /// </summary>
-        public void OnStateChange(int a, int b)
+        public void OnStateChange(int lOldState, int lNewState)
         {
             if (m_OnStateChangeDelegate != null)
             {
                 // An exception thrown by a handler is not caught here, so it passes back through
                 // interop to the player that raised the event.
-                m_OnStateChangeDelegate(a, b);
+                m_OnStateChangeDelegate(lOldState, lNewState);
             }
         }
         
-        public void OnBuffering(int a, int b)
+        public void OnBuffering(int lFlags, int lPercentage)
         {
             if (m_OnBufferingDelegate != null)
             {
-                m_OnBufferingDelegate(a, b);
+                m_OnBufferingDelegate(lFlags, lPercentage);
             }
         }
         
-        public void OnKeyPress(int a, int b)
+        public void OnKeyPress(int nFlags, int nKey)
         {
             if (m_OnKeyPressDelegate != null)
             {
-                m_OnKeyPressDelegate(a, b);
+                m_OnKeyPressDelegate(nFlags, nKey);
             }
         }
         
-        public void OnKeyUp(int a, int b)
+        public void OnKeyUp(int nFlags, int nKey)
         {
             if (m_OnKeyUpDelegate != null)
             {
-                m_OnKeyUpDelegate(a, b);
+                m_OnKeyUpDelegate(nFlags, nKey);
             }
         }
         
-        public void OnKeyDown(int a, int b)
+        public void OnKeyDown(int nFlags, int nKey)
         {
             if (m_OnKeyDownDelegate != null)
             {
-                m_OnKeyDownDelegate(a, b);
+                m_OnKeyDownDelegate(nFlags, nKey);
             }
         }
         
@@ -95,43 +95,43 @@ namespace RealAudioObjects
         /// The three integers go to the handler in the order the player supplies them. No
         /// reordering or conversion happens, and the same holds for the other button events.
         /// </summary>
-        public void OnMouseMove(int a, int b, int c)
+        public void OnMouseMove(int nFlags, int nX, int nY)
         {
             if (m_OnMouseMoveDelegate != null)
             {
-                m_OnMouseMoveDelegate(a, b, c);
+                m_OnMouseMoveDelegate(nFlags, nX, nY);
             }
         }
         
-        public void OnRButtonUp(int a, int b, int c)
+        public void OnRButtonUp(int nFlags, int nX, int nY)
         {
             if (m_OnRButtonUpDelegate != null)
             {
-                m_OnRButtonUpDelegate(a, b, c);
+                m_OnRButtonUpDelegate(nFlags, nX, nY);
             }
         }
         
-        public void OnRButtonDown(int a, int b, int c)
+        public void OnRButtonDown(int nFlags, int nX, int nY)
         {
             if (m_OnRButtonDownDelegate != null)
             {
-                m_OnRButtonDownDelegate(a, b, c);
+                m_OnRButtonDownDelegate(nFlags, nX, nY);
             }
         }
         
-        public void OnLButtonUp(int a, int b, int c)
+        public void OnLButtonUp(int nFlags, int nX, int nY)
         {
             if (m_OnLButtonUpDelegate != null)
             {
-                m_OnLButtonUpDelegate(a, b, c);
+                m_OnLButtonUpDelegate(nFlags, nX, nY);
             }
         }
         
-        public void OnLButtonDown(int a, int b, int c)
+        public void OnLButtonDown(int nFlags, int nX, int nY)
         {
             if (m_OnLButtonDownDelegate != null)
             {
-                m_OnLButtonDownDelegate(a, b, c);
+                m_OnLButtonDownDelegate(nFlags, nX, nY);
             }
         }
         
@@ -163,35 +163,35 @@ namespace RealAudioObjects
             }
         }
         
-        public void OnPostSeek(int a, int b)
+        public void OnPostSeek(int lOldTime, int lNewTime)
         {
             if (m_OnPostSeekDelegate != null)
             {
-                m_OnPostSeekDelegate(a, b);
+                m_OnPostSeekDelegate(lOldTime, lNewTime);
             }
         }
         
-        public void OnPreSeek(int a, int b)
+        public void OnPreSeek(int lOldTime, int lNewTime)
         {
             if (m_OnPreSeekDelegate != null)
             {
-                m_OnPreSeekDelegate(a, b);
+                m_OnPreSeekDelegate(lOldTime, lNewTime);
             }
         }
         
-        public void OnContacting(string a)
+        public void OnContacting(string bstrContacting)
         {
             if (m_OnContactingDelegate != null)
             {
-                m_OnContactingDelegate(a);
+                m_OnContactingDelegate(bstrContacting);
             }
         }
         
-        public void OnStatsInfoChange(string a)
+        public void OnStatsInfoChange(string bstrStats)
         {
             if (m_OnStatsInfoChangeDelegate != null)
             {
-                m_OnStatsInfoChangeDelegate(a);
+                m_OnStatsInfoChangeDelegate(bstrStats);
             }
         }
         
@@ -199,51 +199,51 @@ namespace RealAudioObjects
         /// All six arguments are passed through as received. A null string from the player reaches
         /// the handler as null.
         /// </summary>
-        public void OnErrorMessage(short a, int b, int c, string d, string e, string f)
+        public void OnErrorMessage(short uSeverity, int uRMACode, int uUserCode, string pUserString, string pMoreInfoURL, string pErrorString)
         {
             if (m_OnErrorMessageDelegate != null)
             {
-                m_OnErrorMessageDelegate(a, b, c, d, e, f);
+                m_OnErrorMessageDelegate(uSeverity, uRMACode, uUserCode, pUserString, pMoreInfoURL, pErrorString);
             }
         }
         
-        public void OnPlayStateChange(int a)
+        public void OnPlayStateChange(int lNewState)
         {
             if (m_OnPlayStateChangeDelegate != null)
             {
-                m_OnPlayStateChangeDelegate(a);
+                m_OnPlayStateChangeDelegate(lNewState);
             }
         }
         
-        public void OnCopyrightChange(string a)
+        public void OnCopyrightChange(string bstrCopyright)
         {
             if (m_OnCopyrightChangeDelegate != null)
             {
-                m_OnCopyrightChangeDelegate(a);
+                m_OnCopyrightChangeDelegate(bstrCopyright);
             }
         }
         
-        public void OnAuthorChange(string a)
+        public void OnAuthorChange(string bstrAuthor)
         {
             if (m_OnAuthorChangeDelegate != null)
             {
-                m_OnAuthorChangeDelegate(a);
+                m_OnAuthorChangeDelegate(bstrAuthor);
             }
         }
         
-        public void OnTitleChange(string a)
+        public void OnTitleChange(string bstrTitle)
         {
             if (m_OnTitleChangeDelegate != null)
             {
-                m_OnTitleChangeDelegate(a);
+                m_OnTitleChangeDelegate(bstrTitle);
             }
         }
         
-        public void OnMuteChange(int a)
+        public void OnMuteChange(int bMute)
         {
             if (m_OnMuteChangeDelegate != null)
             {
-                m_OnMuteChangeDelegate(a);
+                m_OnMuteChangeDelegate(bMute);
             }
         }
         
@@ -251,27 +251,27 @@ namespace RealAudioObjects
         /// The volume arrives as a short, unlike the int used by the other numeric events. The
         /// handler's delegate type has to take a short as well.
         /// </summary>
-        public void OnVolumeChange(short a)
+        public void OnVolumeChange(short nVol)
         {
             if (m_OnVolumeChangeDelegate != null)
             {
-                m_OnVolumeChangeDelegate(a);
+                m_OnVolumeChangeDelegate(nVol);
             }
         }
         
-        public void OnPositionChange(int a, int b)
+        public void OnPositionChange(int lPos, int lLen)
         {
             if (m_OnPositionChangeDelegate != null)
             {
-                m_OnPositionChangeDelegate(a, b);
+                m_OnPositionChangeDelegate(lPos, lLen);
             }
         }
         
-        public void OnShowStatus(string a)
+        public void OnShowStatus(string statusText)
         {
             if (m_OnShowStatusDelegate != null)
             {
-                m_OnShowStatusDelegate(a);
+                m_OnShowStatusDelegate(statusText);
             }
         }
         
@@ -283,19 +283,19 @@ namespace RealAudioObjects
             }
         }
         
-        public void OnClipOpened(string a, string b)
+        public void OnClipOpened(string shortClipName, string url)
         {
             if (m_OnClipOpenedDelegate != null)
             {
-                m_OnClipOpenedDelegate(a, b);
+                m_OnClipOpenedDelegate(shortClipName, url);
             }
         }
         
-        public void OnGotoURL(string a, string b)
+        public void OnGotoURL(string url, string target)
         {
             if (m_OnGotoURLDelegate != null)
             {
-                m_OnGotoURLDelegate(a, b);
+                m_OnGotoURLDelegate(url, target);
             }
         }
         
